@@ -20,6 +20,7 @@ Public Class Start
             ' The designer leaves the form minimized, so it stays hidden without this.
             splash.WindowState = FormWindowState.Normal
             splash.Refresh()
+            Application.DoEvents()
             Dim r1 As Random = New Random
             Dim r2 As Random = New Random
             ' Runs exactly 100 steps to match Maximum = 100, because raising Value past Maximum
@@ -32,6 +33,7 @@ Public Class Start
             Next
 
             splash.Close()
+            Application.DoEvents()
         End If
         '*******************************
         '　↓ Openロゴ(コンソール側)
